@@ -86,7 +86,9 @@ Public Class ReceptionTests
         Ui.Run(Sub()
                    MyProject.Forms.受付.Show()
                    Dim page As String = Ui.Output(Sub() MyProject.Forms.受付.目次CToolStripMenuItem.PerformClick())
-                   Assert.Equal("iexplore: " & ini.Replace("user.ini", "manual.htm"), page)
+                   Dim manual As String = IO.Path.Combine(クイズゲーム.受付.GetAppPath(), "manual.htm")
+                   Assert.True(IO.File.Exists(manual))
+                   Assert.Equal("iexplore: " & manual, page)
                End Sub)
     End Sub
 
