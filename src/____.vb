@@ -363,6 +363,7 @@ Public Class 問題作成
                     End If
                     henkou = False
             End Select
+            fpath = IO.Path.ChangeExtension(fpath, Nothing)
         End If
     End Sub
 
@@ -430,7 +431,7 @@ Public Class 問題作成
                 Case 3
                     fpath = SFD.FileName
                     sakujo()
-                    DataSet1.WriteXml(fpath, XmlWriteMode.WriteSchema)
+                    DataSet1.WriteXml(fpath & ".aqst", XmlWriteMode.WriteSchema)
                     上書き保存SToolStripMenuItem.Enabled = True
                     henkou = False
             End Select
