@@ -47,7 +47,7 @@ Public Module Ui
     End Sub
 
     'フォームのイベントを処理させる
-    Public Sub Pump(Optional ByVal milliseconds As Integer = 100)
+    Public Sub Pump(ByVal milliseconds As Integer)
         Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
         Do
             Application.DoEvents()
@@ -113,9 +113,11 @@ Public Module Ui
     'ダイアログの中のコントロール
     Public Function Field(Of T)(ByVal owner As Object, ByVal name As String) As T
         Dim type As Type = owner.GetType()
-        Do While type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
+        Dim found As FieldInfo = type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Do While found Is Nothing
             type = type.BaseType
+            found = type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
         Loop
-        Return CType(type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner), T)
+        Return CType(found.GetValue(owner), T)
     End Function
 End Module
