@@ -155,7 +155,7 @@ Namespace DataSet1TableAdapters
                 ", @問題文, @選択肢1, @選択肢2, @選択肢3, @選択肢4, @選択肢5, @ヒント, @解説文, @解答肢, @制限時"& _ 
                 "間, @表ファイル, @音楽ファイル, @画像ファイル, @動画ファイル);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT [No.], 問題ラベル,"& _ 
                 " 問題形式, 問題文, 選択肢1, 選択肢2, 選択肢3, 選択肢4, 選択肢5, ヒント, 解説文, 解答肢, 制限時間,"& _ 
-                " 表ファイル, 音楽ファイル, 画像ファイル, 動画ファイル FROM 問題用紙 WHERE (No = @No_)"
+                " 表ファイル, 音楽ファイル, 画像ファイル, 動画ファイル FROM 問題用紙 WHERE ([No.] = @p1)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "No.", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@問題ラベル", Global.System.Data.SqlDbType.Text, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "問題ラベル", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -174,7 +174,7 @@ Namespace DataSet1TableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@音楽ファイル", Global.System.Data.SqlDbType.Image, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "音楽ファイル", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@画像ファイル", Global.System.Data.SqlDbType.Image, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "画像ファイル", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@動画ファイル", Global.System.Data.SqlDbType.Image, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "動画ファイル", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@No_", Global.System.Data.SqlDbType.Variant, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@No_", Global.System.Data.SqlDbType.Variant, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "No.", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[問題用紙] SET [No.] = @p1, [問題ラベル] = @問題ラベル, [問題形式] = @問題形式,"& _ 
@@ -184,7 +184,7 @@ Namespace DataSet1TableAdapters
                 "ル] = @画像ファイル, [動画ファイル] = @動画ファイル WHERE (([No.] = @p2) AND ((@IsNull_制限"& _ 
                 "時間 = 1 AND [制限時間] IS NULL) OR ([制限時間] = @Original_制限時間)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT [No.], 問"& _ 
                 "題ラベル, 問題形式, 問題文, 選択肢1, 選択肢2, 選択肢3, 選択肢4, 選択肢5, ヒント, 解説文, 解答肢, "& _ 
-                "制限時間, 表ファイル, 音楽ファイル, 画像ファイル, 動画ファイル FROM 問題用紙 WHERE (No = @No_"& _ 
+                "制限時間, 表ファイル, 音楽ファイル, 画像ファイル, 動画ファイル FROM 問題用紙 WHERE ([No.] = @p1"& _ 
                 ")"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "No.", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -207,7 +207,7 @@ Namespace DataSet1TableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p2", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "No.", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_制限時間", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "制限時間", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_制限時間", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "制限時間", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@No_", Global.System.Data.SqlDbType.Variant, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@No_", Global.System.Data.SqlDbType.Variant, 1024, Global.System.Data.ParameterDirection.Input, 0, 0, "No.", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
