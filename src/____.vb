@@ -7,7 +7,7 @@ Public Class 問題作成
         Return IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
     End Function
     Public fpath As String
-    Public lastpage, henkou As Boolean
+    Public lastpage, henkou, resetting As Boolean
     Public strtmp As String
     Private Sub Test_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         問題用紙TableAdapter.Fill(DataSet1.問題用紙)
@@ -122,6 +122,7 @@ Public Class 問題作成
         End If
     End Sub
     Private Sub reset()
+        resetting = True
         T1.Text = ""
         T2.Text = ""
         T3.Text = ""
@@ -138,14 +139,19 @@ Public Class 問題作成
         T14.Text = ""
         T15.Text = ""
         T16.Text = ""
+        resetting = False
     End Sub
     Private Sub T17_TextChanged(sender As Object, e As EventArgs) Handles T17.TextChanged
         Dim mondai_no As Integer
-        mondai_no = CInt(T17.Text)
+        If IsNumeric(T17.Text) Then mondai_no = CInt(T17.Text)
         If mondai_no > 0 Then
             mondai_no = Convert.ToInt32(Math.Round(mondai_no))
             reset()
             If DGV1.Rows.Count > 1 Then
+                If mondai_no > DGV1.Rows.Count - 1 Then
+                    T17.Text = CStr(DGV1.Rows.Count - 1)
+                    Exit Sub
+                End If
                 If DGV1.Item(1, mondai_no).Value.ToString = "" Then
                 Else
                     T1.Text = DGV1.Item(1, mondai_no).Value
@@ -211,12 +217,14 @@ Public Class 問題作成
                     T16.Text = DGV1.Item(16, mondai_no).Value
                 End If
                 Label19.Text = "/ " & Str(DGV1.Rows.Count - 1)
-                If mondai_no = DGV1.Rows.Count Then
+                If mondai_no = DGV1.Rows.Count - 1 Then
                     lastpage = True
+                Else
+                    lastpage = False
                 End If
             End If
         Else
-            If CDbl(T17.Text) <= 0 Then
+            If Val(T17.Text) <= 0 Then
                 T17.Text = "1"
             Else
                 If T17.Text.Contains(".") Then
@@ -623,7 +631,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T1.Text = "" Then
-            If DGV1.Item(1, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(1, mondai_no).Value = CType(T1.Text, String)
             End If
             Exit Sub
@@ -649,7 +657,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T3.Text = "" Then
-            If DGV1.Item(3, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(3, mondai_no).Value = CType(T3.Text, String)
             End If
             Exit Sub
@@ -662,7 +670,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T4.Text = "" Then
-            If DGV1.Item(4, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(4, mondai_no).Value = CType(T4.Text, String)
             End If
             Exit Sub
@@ -675,7 +683,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T5.Text = "" Then
-            If DGV1.Item(5, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(5, mondai_no).Value = CType(T5.Text, String)
             End If
             Exit Sub
@@ -688,7 +696,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T6.Text = "" Then
-            If DGV1.Item(6, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(6, mondai_no).Value = CType(T6.Text, String)
             End If
             Exit Sub
@@ -701,7 +709,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T7.Text = "" Then
-            If DGV1.Item(7, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(7, mondai_no).Value = CType(T7.Text, String)
             End If
             Exit Sub
@@ -714,7 +722,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T8.Text = "" Then
-            If DGV1.Item(8, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(8, mondai_no).Value = CType(T8.Text, String)
             End If
             Exit Sub
@@ -727,7 +735,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T9.Text = "" Then
-            If DGV1.Item(9, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(9, mondai_no).Value = CType(T9.Text, String)
             End If
             Exit Sub
@@ -740,7 +748,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T10.Text = "" Then
-            If DGV1.Item(10, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(10, mondai_no).Value = CType(T10.Text, String)
             End If
             Exit Sub
@@ -753,6 +761,9 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T11.Text = "" Then
+            If Not resetting Then
+                DGV1.Item(11, mondai_no).Value = CType(T11.Text, String)
+            End If
             Exit Sub
         End If
         last()
@@ -767,7 +778,7 @@ Public Class 問題作成
             T12.Text = T20.Text
         End If
         If T12.Text = "" Then
-            If DGV1.Item(12, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(12, mondai_no).Value = CType(T12.Text, String)
             End If
             Exit Sub
@@ -780,7 +791,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T13.Text = "" Then
-            If DGV1.Item(13, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(13, mondai_no).Value = CType(T13.Text, String)
             End If
             Exit Sub
@@ -793,7 +804,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T14.Text = "" Then
-            If DGV1.Item(14, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(14, mondai_no).Value = CType(T14.Text, String)
             End If
             Exit Sub
@@ -806,7 +817,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T15.Text = "" Then
-            If DGV1.Item(15, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(15, mondai_no).Value = CType(T15.Text, String)
             End If
             Exit Sub
@@ -819,7 +830,7 @@ Public Class 問題作成
         Dim mondai_no As Integer
         mondai_no = CInt(T17.Text)
         If T16.Text = "" Then
-            If DGV1.Item(16, mondai_no).Value.ToString.Length <= 1 Then
+            If Not resetting Then
                 DGV1.Item(16, mondai_no).Value = CType(T16.Text, String)
             End If
             Exit Sub

@@ -84,6 +84,39 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub ページ番号が数字でないか最後より後なら直す()
+        Ui.Run(Sub()
+                   Dim editor As クイズゲーム.問題作成 = Open()
+                   editor.T1.Text = "問1"
+                   editor.Button7.PerformClick()
+                   editor.T1.Text = "問2"
+                   For Each typed As String In {"", "a"}
+                       editor.T17.Text = typed
+                       Assert.Equal({"1", "問1"}, {editor.T17.Text, editor.T1.Text})
+                   Next
+                   editor.T17.Text = "9"
+                   Assert.Equal({"2", "問2"}, {editor.T17.Text, editor.T1.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 消した入力は消え1文字の入力はページを移っても残る()
+        Ui.Run(Sub()
+                   Dim editor As クイズゲーム.問題作成 = Open()
+                   editor.T1.Text = "問1"
+                   editor.T11.Text = "3"
+                   editor.T1.Text = ""
+                   editor.T11.Text = ""
+                   Assert.Equal({"", ""}, {Cell(editor, 1, "問題ラベル"), Cell(editor, 1, "解答肢")})
+                   editor.T4.Text = "ア"
+                   editor.T12.Text = "5"
+                   editor.Button7.PerformClick()
+                   editor.Button5.PerformClick()
+                   Assert.Equal({"ア", "5"}, {editor.T4.Text, editor.T12.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 特殊素材の参照で選んだファイルが入る()
         Ui.Run(Sub()
                    Dim editor As クイズゲーム.問題作成 = Open()
