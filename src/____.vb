@@ -910,6 +910,14 @@ Public Class 問題作成
             If TextBox1.Text = "" Then
                 MessageBox.Show("出題ファイル名が指定されていません。")
             Else
+                '前回の出力で作ったフォルダは、中の問題ファイルと特殊ファイルを消して作り直す
+                If System.IO.Directory.Exists(saki) Then
+                    System.IO.File.Delete(saki + "\" + TextBox1.Text + ".bcm")
+                    If System.IO.Directory.Exists(houkou) Then
+                        System.IO.Directory.Delete(houkou, True)
+                    End If
+                    System.IO.Directory.Delete(saki)
+                End If
                 sakujo()
                 DataSet1.WriteXml(saki, XmlWriteMode.WriteSchema)
                 EncryptFile1(saki, "QUESTION_FILE_KEY_PLACEHOLDER")

@@ -348,7 +348,6 @@ Public Class EditorTests
                    IO.File.WriteAllText(table, "1,2,3")
                    Dim missing As String = IO.Path.Combine(dir, "ない.wav")
                    Dim editor As クイズゲーム.問題作成 = Open()
-                   editor.T0.Text = "タイトル"
                    editor.T4.Text = "選択肢ア"
                    editor.T13.Text = table
                    editor.T14.Text = missing
@@ -357,9 +356,14 @@ Public Class EditorTests
                    editor.Button14.PerformClick()
                    Assert.Equal(dir, editor.TextBox4.Text)
                    editor.TextBox1.Text = "mondai"
-                   Ui.Answer(DialogResult.OK)
-                   editor.Button13.PerformClick()
-                   Assert.Equal(vbCrLf & missing & vbCrLf & "が見つかりません", Ui.Messages.Single())
+                   '同じ名前でもう一度出力すると前の出力に置き換わる
+                   For Each title As String In {"前のタイトル", "タイトル"}
+                       editor.T0.Text = title
+                       Ui.Answer(DialogResult.OK)
+                       editor.Button13.PerformClick()
+                   Next
+                   Dim message As String = vbCrLf & missing & vbCrLf & "が見つかりません"
+                   Assert.Equal({message, message}, Ui.Messages)
                    Dim output As String = IO.Path.Combine(dir, "mondai")
                    クイズゲーム.問題作成.DecryptFile1(IO.Path.Combine(output, "mondai.bcm"), QuestionKey)
                    Assert.Equal({"タイトル", ""}, Titles(IO.Path.Combine(output, "mondai")))
