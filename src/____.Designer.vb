@@ -845,7 +845,7 @@ Partial Class 問題作成
         '
         'OFD4
         '
-        Me.OFD4.Filter = "動画ファイル(*.avi;*.mapg)|*.avi;*.mapg"
+        Me.OFD4.Filter = "動画ファイル(*.avi;*.mpg)|*.avi;*.mpg"
         '
         'OFD
         '

@@ -500,17 +500,20 @@ Public Class 問題作成
         Dim outFile As New FileStream(output_file_name, FileMode.Create, FileAccess.Write)
         Dim data(255) As Byte
         Dim size As Integer
-        Do
-            '読み込む
-            size = cs.Read(data, 0, data.Length)
-            If size > 0 Then
-                '書き込む
-                outFile.Write(data, 0, size)
-            End If
-        Loop While size > 0
-        cs.Close()
-        encStream.Close()
-        outFile.Close()
+        Try
+            Do
+                '読み込む
+                size = cs.Read(data, 0, data.Length)
+                If size > 0 Then
+                    '書き込む
+                    outFile.Write(data, 0, size)
+                End If
+            Loop While size > 0
+            cs.Close()
+        Finally
+            encStream.Close()
+            outFile.Close()
+        End Try
     End Sub
     Private Shared Function ResizeBytesArray(bytes As Byte(), newSize As Integer) As Byte()
         Dim newBytes As Byte() = New Byte(newSize - 1) {}
@@ -587,17 +590,20 @@ Public Class 問題作成
         Dim outFile As New FileStream(output_file_name, FileMode.Create, FileAccess.Write)
         Dim data(255) As Byte
         Dim size As Integer
-        Do
-            '読み込む
-            size = cs.Read(data, 0, data.Length)
-            If size > 0 Then
-                '書き込む
-                outFile.Write(data, 0, size)
-            End If
-        Loop While size > 0
-        cs.Close()
-        encStream.Close()
-        outFile.Close()
+        Try
+            Do
+                '読み込む
+                size = cs.Read(data, 0, data.Length)
+                If size > 0 Then
+                    '書き込む
+                    outFile.Write(data, 0, size)
+                End If
+            Loop While size > 0
+            cs.Close()
+        Finally
+            encStream.Close()
+            outFile.Close()
+        End Try
     End Sub
     Private Shared Function ResizeBytesArray1(bytes As Byte(), newSize As Integer) As Byte()
         Dim newBytes As Byte() = New Byte(newSize - 1) {}
