@@ -7,12 +7,16 @@ Public Class 受付
         TreeView2.ExpandAll()
         PictureBox1.BackgroundImage = My.Resources.受付
         Panel1.BackgroundImage = My.Resources.受付
-        inimage2()
-        ' Hiding the box after the fade leaves Panel1 in view, which already holds the same image.
-        PictureBox1.Visible = False
         userini()
         ' With 2000 ms, the returning-user messages change every 2 seconds.
         Timer1.Interval = 2000
+    End Sub
+
+    ' The fade runs once the form is on screen, so its frames can be seen.
+    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+        inimage2()
+        ' Hiding the box after the fade leaves Panel1 in view, which already holds the same image.
+        PictureBox1.Visible = False
     End Sub
 
     '起動時にユーザーの有無を読み込み该当する文字を表示させる
@@ -64,6 +68,7 @@ Public Class 受付
         g.DrawImage(bmp, 0, 0)
         g2.Dispose()
         bmp.Dispose()
+        imgAttrs.Dispose()
     End Sub
 
     '受付背景2回目フェイル
@@ -77,7 +82,9 @@ Public Class 受付
         Do
             Console.WriteLine(x * 0.05F)
             ' Alpha climbs from 0.05 at x = 1 to 1.0 at x = 20, in 20 steps.
+            Application.DoEvents()
             DrawFadedImage(g, xImage, x * 0.05F)
+            System.Threading.Thread.Sleep(50)
             x = x + 1
         Loop Until x > 20
         xImage.Dispose()
@@ -95,7 +102,9 @@ Public Class 受付
             Console.WriteLine(x * 0.05F)
             ' Alpha falls from 1.0 at x = 20 to 0.0 at x = 0, 21 steps, so the last frame is plain
             ' black.
+            Application.DoEvents()
             DrawFadedImage(g, xImage, x * 0.05F)
+            System.Threading.Thread.Sleep(50)
             x = x + -1
         Loop Until x < 0
         xImage.Dispose()
@@ -167,6 +176,7 @@ Public Class 受付
         ' new one.
         Test.DataSet1.Clear()
         Test.DataSet1.ReadXml(readxml)
+        readxml.Close()
         Mode.Show()
     End Sub
 
@@ -189,6 +199,7 @@ Public Class 受付
         Test.Show()
         Test.DataSet1.Clear()
         Test.DataSet1.ReadXml(readxml)
+        readxml.Close()
         Mode.Show()
     End Sub
 
