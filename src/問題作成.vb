@@ -9,7 +9,7 @@ Public Class 問題作成
     Public fpath As String
     Public lastpage, henkou, resetting As Boolean
     Public strtmp As String
-    Private Sub Test_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 問題作成_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         問題用紙TableAdapter.Fill(DataSet1.問題用紙)
         問題用紙TableAdapter.Fill(DataSet1.問題用紙)
         Me.DataSet1.問題用紙.Rows.Add("00001")
