@@ -8,9 +8,7 @@ Public Class 問題作成
     End Function
     Public fpath As String
     Public lastpage, henkou, resetting As Boolean
-    Public strtmp As String
     Private Sub 問題作成_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        問題用紙TableAdapter.Fill(DataSet1.問題用紙)
         問題用紙TableAdapter.Fill(DataSet1.問題用紙)
         Me.DataSet1.問題用紙.Rows.Add("00001")
         Me.DataSet1.問題用紙.Rows.Add("00002")
@@ -145,7 +143,6 @@ Public Class 問題作成
         Dim mondai_no As Integer
         If IsNumeric(T17.Text) Then mondai_no = CInt(T17.Text)
         If mondai_no > 0 Then
-            mondai_no = Convert.ToInt32(Math.Round(mondai_no))
             reset()
             If DGV1.Rows.Count > 1 Then
                 If mondai_no > DGV1.Rows.Count - 1 Then
@@ -242,7 +239,7 @@ Public Class 問題作成
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Dim mondai_no As Integer
-        mondai_no = CInt(DGV1.RowCount) - 1
+        mondai_no = DGV1.RowCount - 1
         If mondai_no >= 1 Then
             T17.Text = CStr(CDbl(T17.Text) - 1)
         End If
@@ -250,7 +247,7 @@ Public Class 問題作成
     Private Sub tuika()
         Dim mondai_no As String
         mondai_no = CStr(DataSet1.問題用紙.Rows.Count + 1)
-        Select Case (mondai_no.ToString.Count - 1)
+        Select Case (mondai_no.Count - 1)
             Case 0
                 mondai_no = "0000" & mondai_no
             Case 1
@@ -412,7 +409,6 @@ Public Class 問題作成
         上書き保存SToolStripMenuItem.Enabled = True
         henkou = False
         File.Delete(fpath)
-        henkou = False
     End Sub
 
     Private Sub 名前を付けて保存AToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 名前を付けて保存AToolStripMenuItem.Click
@@ -638,12 +634,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T1.Text = "" Then
             If Not resetting Then
-                DGV1.Item(1, mondai_no).Value = CType(T1.Text, String)
+                DGV1.Item(1, mondai_no).Value = T1.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(1, mondai_no).Value = CType(T1.Text, String)
+        DGV1.Item(1, mondai_no).Value = T1.Text
     End Sub
 
     Private Sub T2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles T2.SelectedIndexChanged
@@ -651,12 +647,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T2.Text = "" Then
             If DGV1.Item(2, mondai_no).Value.ToString.Length <= 1 Then
-                DGV1.Item(2, mondai_no).Value = CType(T2.Text, String)
+                DGV1.Item(2, mondai_no).Value = T2.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(2, mondai_no).Value = CType(T2.Text, String)
+        DGV1.Item(2, mondai_no).Value = T2.Text
     End Sub
 
     Private Sub T3_TextChanged(sender As Object, e As EventArgs) Handles T3.TextChanged
@@ -664,12 +660,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T3.Text = "" Then
             If Not resetting Then
-                DGV1.Item(3, mondai_no).Value = CType(T3.Text, String)
+                DGV1.Item(3, mondai_no).Value = T3.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(3, mondai_no).Value = CType(T3.Text, String)
+        DGV1.Item(3, mondai_no).Value = T3.Text
     End Sub
 
     Private Sub T4_TextChanged(sender As Object, e As EventArgs) Handles T4.TextChanged
@@ -677,12 +673,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T4.Text = "" Then
             If Not resetting Then
-                DGV1.Item(4, mondai_no).Value = CType(T4.Text, String)
+                DGV1.Item(4, mondai_no).Value = T4.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(4, mondai_no).Value = CType(T4.Text, String)
+        DGV1.Item(4, mondai_no).Value = T4.Text
     End Sub
 
     Private Sub T5_TextChanged(sender As Object, e As EventArgs) Handles T5.TextChanged
@@ -690,12 +686,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T5.Text = "" Then
             If Not resetting Then
-                DGV1.Item(5, mondai_no).Value = CType(T5.Text, String)
+                DGV1.Item(5, mondai_no).Value = T5.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(5, mondai_no).Value = CType(T5.Text, String)
+        DGV1.Item(5, mondai_no).Value = T5.Text
     End Sub
 
     Private Sub T6_TextChanged(sender As Object, e As EventArgs) Handles T6.TextChanged
@@ -703,12 +699,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T6.Text = "" Then
             If Not resetting Then
-                DGV1.Item(6, mondai_no).Value = CType(T6.Text, String)
+                DGV1.Item(6, mondai_no).Value = T6.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(6, mondai_no).Value = CType(T6.Text, String)
+        DGV1.Item(6, mondai_no).Value = T6.Text
     End Sub
 
     Private Sub T7_TextChanged(sender As Object, e As EventArgs) Handles T7.TextChanged
@@ -716,12 +712,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T7.Text = "" Then
             If Not resetting Then
-                DGV1.Item(7, mondai_no).Value = CType(T7.Text, String)
+                DGV1.Item(7, mondai_no).Value = T7.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(7, mondai_no).Value = CType(T7.Text, String)
+        DGV1.Item(7, mondai_no).Value = T7.Text
     End Sub
 
     Private Sub T8_TextChanged(sender As Object, e As EventArgs) Handles T8.TextChanged
@@ -729,12 +725,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T8.Text = "" Then
             If Not resetting Then
-                DGV1.Item(8, mondai_no).Value = CType(T8.Text, String)
+                DGV1.Item(8, mondai_no).Value = T8.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(8, mondai_no).Value = CType(T8.Text, String)
+        DGV1.Item(8, mondai_no).Value = T8.Text
     End Sub
 
     Private Sub T9_TextChanged(sender As Object, e As EventArgs) Handles T9.TextChanged
@@ -742,12 +738,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T9.Text = "" Then
             If Not resetting Then
-                DGV1.Item(9, mondai_no).Value = CType(T9.Text, String)
+                DGV1.Item(9, mondai_no).Value = T9.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(9, mondai_no).Value = CType(T9.Text, String)
+        DGV1.Item(9, mondai_no).Value = T9.Text
     End Sub
 
     Private Sub T10_TextChanged(sender As Object, e As EventArgs) Handles T10.TextChanged
@@ -755,12 +751,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T10.Text = "" Then
             If Not resetting Then
-                DGV1.Item(10, mondai_no).Value = CType(T10.Text, String)
+                DGV1.Item(10, mondai_no).Value = T10.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(10, mondai_no).Value = CType(T10.Text, String)
+        DGV1.Item(10, mondai_no).Value = T10.Text
     End Sub
 
     Private Sub T11_TextChanged(sender As Object, e As EventArgs) Handles T11.TextChanged
@@ -768,12 +764,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T11.Text = "" Then
             If Not resetting Then
-                DGV1.Item(11, mondai_no).Value = CType(T11.Text, String)
+                DGV1.Item(11, mondai_no).Value = T11.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(11, mondai_no).Value = CType(T11.Text, String)
+        DGV1.Item(11, mondai_no).Value = T11.Text
     End Sub
 
     Private Sub T12_TextChanged(sender As Object, e As EventArgs) Handles T12.TextChanged
@@ -785,12 +781,12 @@ Public Class 問題作成
         End If
         If T12.Text = "" Then
             If Not resetting Then
-                DGV1.Item(12, mondai_no).Value = CType(T12.Text, String)
+                DGV1.Item(12, mondai_no).Value = T12.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(12, mondai_no).Value = CType(T12.Text, String)
+        DGV1.Item(12, mondai_no).Value = T12.Text
     End Sub
 
     Private Sub T13_TextChanged(sender As Object, e As EventArgs) Handles T13.TextChanged
@@ -798,12 +794,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T13.Text = "" Then
             If Not resetting Then
-                DGV1.Item(13, mondai_no).Value = CType(T13.Text, String)
+                DGV1.Item(13, mondai_no).Value = T13.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(13, mondai_no).Value = CType(T13.Text, String)
+        DGV1.Item(13, mondai_no).Value = T13.Text
     End Sub
 
     Private Sub T14_TextChanged(sender As Object, e As EventArgs) Handles T14.TextChanged
@@ -811,12 +807,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T14.Text = "" Then
             If Not resetting Then
-                DGV1.Item(14, mondai_no).Value = CType(T14.Text, String)
+                DGV1.Item(14, mondai_no).Value = T14.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(14, mondai_no).Value = CType(T14.Text, String)
+        DGV1.Item(14, mondai_no).Value = T14.Text
     End Sub
 
     Private Sub T15_TextChanged(sender As Object, e As EventArgs) Handles T15.TextChanged
@@ -824,12 +820,12 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T15.Text = "" Then
             If Not resetting Then
-                DGV1.Item(15, mondai_no).Value = CType(T15.Text, String)
+                DGV1.Item(15, mondai_no).Value = T15.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(15, mondai_no).Value = CType(T15.Text, String)
+        DGV1.Item(15, mondai_no).Value = T15.Text
     End Sub
 
     Private Sub T16_TextChanged(sender As Object, e As EventArgs) Handles T16.TextChanged
@@ -837,24 +833,24 @@ Public Class 問題作成
         mondai_no = CInt(T17.Text)
         If T16.Text = "" Then
             If Not resetting Then
-                DGV1.Item(16, mondai_no).Value = CType(T16.Text, String)
+                DGV1.Item(16, mondai_no).Value = T16.Text
             End If
             Exit Sub
         End If
         last()
-        DGV1.Item(16, mondai_no).Value = CType(T16.Text, String)
+        DGV1.Item(16, mondai_no).Value = T16.Text
     End Sub
 
     Private Sub T19_TextChanged(sender As Object, e As EventArgs) Handles T19.TextChanged
-        DGV1.Item(3, 0).Value = CType(T19.Text, String)
+        DGV1.Item(3, 0).Value = T19.Text
     End Sub
 
     Private Sub T18_TextChanged(sender As Object, e As EventArgs) Handles T18.TextChanged
-        DGV1.Item(2, 0).Value = CType(T18.Text, String)
+        DGV1.Item(2, 0).Value = T18.Text
     End Sub
 
     Private Sub T0_TextChanged(sender As Object, e As EventArgs) Handles T0.TextChanged
-        DGV1.Item(1, 0).Value = CType(T0.Text, String)
+        DGV1.Item(1, 0).Value = T0.Text
     End Sub
     Private Sub DGV1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV1.CellValueChanged
         henkou = True
@@ -908,11 +904,11 @@ Public Class 問題作成
             Dim saki, houkou As String
             Dim i, num As Integer
             Dim extra1, extra2, extra3, extra4 As String
-            Dim outputt As String
+            Dim notfound As String
             Dim file1, file2, file3, file4 As String
             saki = TextBox4.Text + "\" + TextBox1.Text
             houkou = saki + "\特殊ファイル"
-            outputt = ""
+            notfound = ""
             If TextBox1.Text = "" Then
                 MessageBox.Show("出題ファイル名が指定されていません。")
             Else
@@ -929,7 +925,7 @@ Public Class 問題作成
                 EncryptFile1(saki, "QUESTION_FILE_KEY_PLACEHOLDER")
                 System.IO.File.Delete(saki)
                 num = DGV1.Rows.Count
-                For i = 1 To num - 1 Step +1
+                For i = 1 To num - 1
                     '表ファイル処理
                     If DGV1.Item(13, i).Value.ToString = "" Then
                     Else
@@ -944,7 +940,7 @@ Public Class 問題作成
                             EncryptFile1(extra1, "QUESTION_FILE_KEY_PLACEHOLDER")
                             System.IO.File.Delete(extra1)
                         Else
-                            outputt = outputt & vbCrLf & file1
+                            notfound = notfound & vbCrLf & file1
                         End If
 
                     End If
@@ -962,7 +958,7 @@ Public Class 問題作成
                             EncryptFile1(extra2, "QUESTION_FILE_KEY_PLACEHOLDER")
                             System.IO.File.Delete(extra2)
                         Else
-                            outputt = outputt & vbCrLf & file2
+                            notfound = notfound & vbCrLf & file2
                         End If
                     End If
                     '画像ファイル処理
@@ -979,7 +975,7 @@ Public Class 問題作成
                             EncryptFile1(extra3, "QUESTION_FILE_KEY_PLACEHOLDER")
                             System.IO.File.Delete(extra3)
                         Else
-                            outputt = outputt & vbCrLf & file3
+                            notfound = notfound & vbCrLf & file3
                         End If
                     End If
                     '動画ファイル処理
@@ -996,7 +992,7 @@ Public Class 問題作成
                             EncryptFile1(extra4, "QUESTION_FILE_KEY_PLACEHOLDER")
                             System.IO.File.Delete(extra4)
                         Else
-                            outputt = outputt & vbCrLf & file4
+                            notfound = notfound & vbCrLf & file4
                         End If
                     End If
 
@@ -1005,9 +1001,9 @@ Public Class 問題作成
             If System.IO.Directory.Exists(houkou) Then
                 System.IO.File.Move(saki + ".bcm", saki + "\" + TextBox1.Text + ".bcm")
             End If
-            If outputt = "" Then
+            If notfound = "" Then
             Else
-                MessageBox.Show(outputt & vbCrLf & "が見つかりません")
+                MessageBox.Show(notfound & vbCrLf & "が見つかりません")
             End If
         Else
             MessageBox.Show("出力先が指定されていません。")
