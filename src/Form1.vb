@@ -19,7 +19,7 @@ Public Class 受付
         PictureBox1.Visible = False
     End Sub
 
-    '起動時にユーザーの有無を読み込み该当する文字を表示させる
+    '起動時にユーザーの有無を読み込み該当する文字を表示させる
     Private Sub userini()
         'ユーザー用のフォルダを作っておく
         System.IO.Directory.CreateDirectory(GetAppPath() + "\user\fa")
@@ -88,7 +88,6 @@ Public Class 受付
             x = x + 1
         Loop Until x > 20
         xImage.Dispose()
-        xImage.Dispose()
         g.Dispose()
     End Sub
 
@@ -105,9 +104,8 @@ Public Class 受付
             Application.DoEvents()
             DrawFadedImage(g, xImage, x * 0.05F)
             System.Threading.Thread.Sleep(50)
-            x = x + -1
+            x = x - 1
         Loop Until x < 0
-        xImage.Dispose()
         xImage.Dispose()
         g.Dispose()
     End Sub
@@ -167,10 +165,8 @@ Public Class 受付
             Exit Sub
         End If
 
-        Dim sConst As System.Reflection.Assembly
         Dim readxml As System.IO.StreamReader
-        sConst = System.Reflection.Assembly.GetExecutingAssembly
-        readxml = New System.IO.StreamReader(sConst.GetManifestResourceStream(xml), System.Text.Encoding.UTF8)
+        readxml = New System.IO.StreamReader(System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(xml), System.Text.Encoding.UTF8)
         Test.Show()
         ' The data set is cleared first so rows from a previously opened set do not mix with the
         ' new one.
@@ -192,10 +188,8 @@ Public Class 受付
             Exit Sub
         End If
 
-        Dim sConst As System.Reflection.Assembly
         Dim readxml As System.IO.StreamReader
-        sConst = System.Reflection.Assembly.GetExecutingAssembly
-        readxml = New System.IO.StreamReader(sConst.GetManifestResourceStream(xml), System.Text.Encoding.UTF8)
+        readxml = New System.IO.StreamReader(System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(xml), System.Text.Encoding.UTF8)
         Test.Show()
         Test.DataSet1.Clear()
         Test.DataSet1.ReadXml(readxml)
@@ -220,35 +214,35 @@ Public Class 受付
 #Region ""
 
     Private Sub タイトルへTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles タイトルへTToolStripMenuItem.Click
-        Dim a As DialogResult
+        Dim ans As DialogResult
         'ダイアログボックスを表示する
-        a = MessageBox.Show("問題を終了しタイトルへ戻りますか？", _
+        ans = MessageBox.Show("問題を終了しタイトルへ戻りますか？", _
             "", _
             MessageBoxButtons.YesNo)
         '戻り値を判定する
-        If (a = DialogResult.Yes) Then
+        If (ans = DialogResult.Yes) Then
             Title.Show()
             Me.Close()
         End If
     End Sub
     Private Sub 終了QToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 終了QToolStripMenuItem.Click
-        Dim a As DialogResult
+        Dim ans As DialogResult
         'ダイアログボックスを表示する
-        a = MessageBox.Show("終了してもよろしいですか？", _
+        ans = MessageBox.Show("終了してもよろしいですか？", _
             "", _
             MessageBoxButtons.YesNo)
         '戻り値を判定する
-        If (a = DialogResult.Yes) Then
+        If (ans = DialogResult.Yes) Then
             Application.Exit()
         End If
 
     End Sub
 
     Private Sub 目次CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 目次CToolStripMenuItem.Click
-        Dim a As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        Dim strExePath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ' Both the program path and the help path are quoted so spaces in either folder do not
         ' split the arguments.
-        Shell("""" & a & "\Internet Explorer\iexplore.exe"" """ & path & """", AppWinStyle.MinimizedFocus)
+        Shell("""" & strExePath & "\Internet Explorer\iexplore.exe"" """ & path & """", AppWinStyle.MinimizedFocus)
 
     End Sub
     Private Sub バージョン情報AToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報AToolStripMenuItem1.Click
