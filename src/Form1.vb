@@ -203,7 +203,7 @@ Public Class 受付
         Select Case Label1.Text
         Case "受講される前に、ユーザー設定の登録をお願いします。"
             ' This is the same value the 新規作成 menu item sets.
-            User.UserName = 1
+            User.UserMode = 1
             User.Show()
             Timer2.Stop()
         Case Else
@@ -250,26 +250,26 @@ Public Class 受付
     End Sub
 
     Private Sub 新規作成ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成ToolStripMenuItem.Click
-        User.UserName = 1
+        User.UserMode = 1
         User.Show()
 
     End Sub
 
     Private Sub ユーザー変更ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ユーザー変更ToolStripMenuItem.Click
-        User.UserName = 2
+        User.UserMode = 2
         User.Show()
 
 
     End Sub
 
     Private Sub 名前変更ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 名前変更ToolStripMenuItem.Click
-        User.UserName = 3
+        User.UserMode = 3
         User.Show()
 
     End Sub
 
     Private Sub ユーザー削除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ユーザー削除ToolStripMenuItem.Click
-        User.UserName = 4
+        User.UserMode = 4
         User.Show()
 
     End Sub

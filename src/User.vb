@@ -1,6 +1,6 @@
 Public Class User
     '1:新規作成 2:ユーザー変更 3:名前変更 4:ユーザー削除
-    Public UserName As Integer
+    Public UserMode As Integer
     'user.ini には登録ユーザー名を1行に1人ずつ、現在のユーザーを先頭に書く
     Private ini As String = 受付.GetAppPath() & "\user.ini"
     Private names As New List(Of String)
@@ -10,7 +10,7 @@ Public Class User
             names.AddRange(System.IO.File.ReadAllLines(ini))
         End If
         ComboBox1.Items.AddRange(names.ToArray)
-        Select Case UserName
+        Select Case UserMode
             Case 1
                 Me.Text = "ユーザー新規作成"
             Case 2
@@ -30,7 +30,7 @@ Public Class User
             MessageBox.Show("ユーザー名を入力してください。")
             Exit Sub
         End If
-        Select Case UserName
+        Select Case UserMode
             Case 1
                 names.Insert(0, name)
             Case 2

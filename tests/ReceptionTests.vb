@@ -44,7 +44,7 @@ Public Class ReceptionTests
                    Ui.Pump(300)
                    Assert.Equal("受講される前に、ユーザー設定の登録をお願いします。", reception.Label1.Text)
                    Assert.True(MyProject.Forms.User.Visible)
-                   Assert.Equal(1, MyProject.Forms.User.UserName)
+                   Assert.Equal(1, MyProject.Forms.User.UserMode)
                End Sub)
     End Sub
 

@@ -20,7 +20,7 @@ Public Class UserTests
                                                           reception.名前変更ToolStripMenuItem, reception.ユーザー削除ToolStripMenuItem}
                        menu(mode - 1).PerformClick()
                        Dim user As クイズゲーム.User = MyProject.Forms.User
-                       Assert.Equal(mode, user.UserName)
+                       Assert.Equal(mode, user.UserMode)
                        If user.ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList Then
                            user.ComboBox1.SelectedItem = name
                        Else
